@@ -47,9 +47,10 @@ Public Class DialogTests
         Dim root = Path.Combine(Path.GetTempPath(), "dtx-browse")
         Using dlg = Open()
             dlg.Show()
-            For Each name In {"EXEPATH", "PATH", "DOCPATH", "TUTORPATH"}
+            Dim names = {"EXEPATH", "PATH", "DOCPATH", "TUTORPATH"}
+            For Each name In names
                 Dim folder = Directory.CreateDirectory(Path.Combine(root, name)).FullName
-                Dim before = {"EXEPATH", "PATH", "DOCPATH", "TUTORPATH"}.ToDictionary(Function(n) n, Function(n) Box(dlg, "txt" & n).Text)
+                Dim before = names.ToDictionary(Function(n) n, Function(n) Box(dlg, "txt" & n).Text)
                 Dim fbd = CType(dlg.GetType().GetProperty("fbd" & name & "browser", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg), FolderBrowserDialog)
                 fbd.SelectedPath = folder
                 Later(Sub() PressInBrowser("OK"))
