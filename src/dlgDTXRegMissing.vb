@@ -10,8 +10,8 @@ Public Class dlgDTXRegMissing
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        txtEXEPATH.Text = EXEPATH
         ' Passed-in values are shown as given; only browsed folders get the trailing "\".
+        txtEXEPATH.Text = EXEPATH
         txtPATH.Text = PATH
         txtDOCPATH.Text = DOCPATH
         txtTUTORPATH.Text = TUTORPATH
