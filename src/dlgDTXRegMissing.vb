@@ -63,8 +63,8 @@ Public Class dlgDTXRegMissing
     End Sub
 
     ''' <summary>
-    ''' Browsed folders normally come back without a trailing "\" so callers can append file names
-    ''' directly, e.g. "C:\Data" becomes "C:\Data\", while a drive root like "C:\" is left as is.
+    ''' Browsed folders normally come back without a trailing "\"; adding one lets callers append file
+    ''' names directly, e.g. "C:\Data" becomes "C:\Data\", while a drive root like "C:\" is left as is.
     ''' </summary>
     Private Function addBackslash(ByVal path As String) As String
 
